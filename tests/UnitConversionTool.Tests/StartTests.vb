@@ -22,6 +22,7 @@ Public Class StartTests
         Ui.Run(
             Sub()
                 Dim Tabs = My.Forms.Main.TabFactsMain.TabPages
+                Ui.TypeInto(My.Forms.Main.txtCustValue1, "1")
                 My.Forms.Main.SettingsToolStripMenuItem.PerformClick()
                 Dim Dialog = My.Forms.Settings
                 Assert.True(Dialog.cbTime.Checked)
