@@ -14,14 +14,12 @@ Namespace Global.ScreenAssist
         End Enum
 
         Friend AppInfo As AssemblyInfo
-        Friend ThisProduct As Product
         Friend ExpiresOnDate As Boolean
         Friend ExpiryDate As Date
         Friend TrialDays As Integer
 
         Friend Sub New(ByVal AppInfo As AssemblyInfo, ByVal ThisProduct As Product, ByVal ExpiresOnDate As Boolean, ByVal ExpiryDate As Date, ByVal TrialDays As Integer)
             Me.AppInfo = AppInfo
-            Me.ThisProduct = ThisProduct
             Me.ExpiresOnDate = ExpiresOnDate
             Me.ExpiryDate = ExpiryDate
             Me.TrialDays = TrialDays
