@@ -45,7 +45,7 @@ Public Module Length
         AddMeasureUnit(Table, "Thou", "Foot", 12000, Main.txtThou, 1, "Thou", "Thous", "mil", Main.lblThou, "", False) ' -- Thou
         AddMeasureUnit(Table, "Furlong", "Foot", 1 / 660.0#, Main.txtFurlong, 1, "Furlong", "Furlongs", "", Main.lblFurlong, "", False) ' -- Furlong
         AddMeasureUnit(Table, "League", "Foot", 1 / 15840.0#, Main.txtLeague, 1, "League", "Leagues", "", Main.lblLeague, "", False) ' -- League
-        AddMeasureUnit(Table, "Fathom", "Foot", 1 / 6.08#, Main.txtFathom, 1, "Fathom", "Fathoms", "", Main.lblFathom, "", False) ' -- Fathom
+        AddMeasureUnit(Table, "Fathom", "Foot", 1 / 6.0#, Main.txtFathom, 1, "Fathom", "Fathoms", "", Main.lblFathom, "", False) ' -- Fathom
         AddMeasureUnit(Table, "FootInchesFeet", "FootInches", 0, Main.txtFootInchesFeet, 2, "Foot", "Feet", "", Main.lblFootInchesFeet, "FootInches", False) ' -- FootInchesFeet
         AddMeasureUnit(Table, "FootInchesInches", "FootInches", 0, Main.txtFootInchesInches, 2, "Inch", "Inches", "", Main.lblFootInchesInches, "FootInches", False) ' -- FootInchesInches
     End Sub

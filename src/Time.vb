@@ -162,21 +162,21 @@ Public Module Time
 #End Region '/Populate Post Fields
 #Region "Helper Calculations"
     Private Function DayOnly(ByVal Minute As Double) As Double
-        Return Math.Floor(Minute / 1440)
+        Return Math.Truncate(Minute / 1440)
     End Function
     Private Function HourOnly(ByVal Minute As Double) As Double
         ' Mod binds looser than /, so this is (Minute / 60) Mod 24. VB Mod keeps the sign of the
         ' dividend, so a negative total yields negative parts.
-        Return Math.Floor(Minute / 60 Mod 24)
+        Return Math.Truncate(Minute / 60 Mod 24)
     End Function
     Private Function MinuteOnly(ByVal Minute As Double) As Double
-        Return Math.Floor(Minute Mod 60)
+        Return Math.Truncate(Minute Mod 60)
     End Function
     Private Function SecondOnly(ByVal Minute As Double) As Double
-        Return Math.Floor(Minute * 60 Mod 60)
+        Return Math.Truncate(Minute * 60 Mod 60)
     End Function
     Private Function MillisecondOnly(ByVal Minute As Double) As Double
-        ' This part is not floored, so fractions of a millisecond remain.
+        ' This part is not truncated, so fractions of a millisecond remain.
         Return Minute * 60 * 1000 Mod 1000
     End Function
 #End Region '/Helper Calculations

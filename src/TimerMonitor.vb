@@ -37,8 +37,7 @@ Friend Class TimerMonitor
         Executed = Now
     End Sub
 
-    Private Function TimeDiff(ByVal PrevTime As Date, ByVal CurrTime As Date) As Integer
-        ' CInt overflows past Integer.MaxValue milliseconds, about 24.8 days.
-        TimeDiff = CInt(CurrTime.Subtract(PrevTime).TotalMilliseconds)
+    Private Function TimeDiff(ByVal PrevTime As Date, ByVal CurrTime As Date) As Long
+        TimeDiff = CLng(CurrTime.Subtract(PrevTime).TotalMilliseconds)
     End Function
 End Class

@@ -71,7 +71,7 @@ Public Module Volume
         AddMeasureUnit(Table, "UKWineBarrel_cu", "Liter", 0.008382229673093043, My.Forms.Main.txtUKWineBarrel_cu, 1, "UK Wine Barrel", "UK Wine Barrels", "", My.Forms.Main.lblUKWineBarrel_cu, "", False)
         AddMeasureUnit(Table, "USLiquidBarrel_cu", "Liter", 0.008389261744966443, My.Forms.Main.txtUSLiquidBarrel_cu, 1, "US Liquid Barrel", "US Liquid Barrels", "", My.Forms.Main.lblUSLiquidBarrel_cu, "", False)
         AddMeasureUnit(Table, "SomaliWaterBarrel_cu", "Liter", 0.005, My.Forms.Main.txtSomaliWaterBarrel_cu, 1, "Somali Water Barrel", "Somali Water Barrels", "", My.Forms.Main.lblSomaliWaterBarrel_cu, "", True)
-        AddMeasureUnit(Table, "USCranberryBarrel_cu", "Liter", 0.010474494605635279, My.Forms.Main.txtUSCranberryBarrel_cu, 1, "US Cranberry Barrel", "US Cranberry Barrels", "", My.Forms.Main.lblUSLiquidBarrel_cu, "", False)
+        AddMeasureUnit(Table, "USCranberryBarrel_cu", "Liter", 0.010474494605635279, My.Forms.Main.txtUSCranberryBarrel_cu, 1, "US Cranberry Barrel", "US Cranberry Barrels", "", My.Forms.Main.lblUSCranberryBarrel_cu, "", False)
         AddMeasureUnit(Table, "USBeerBarrel_cu", "Liter", 0.008525149190110827, My.Forms.Main.txtUSBeerBarrel_cu, 1, "USBeer Barrel", "US Beer Barrels", "", My.Forms.Main.lblUSBeerBarrel_cu, "", False)
 
     End Sub

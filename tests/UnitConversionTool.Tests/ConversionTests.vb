@@ -15,6 +15,7 @@ Public Class ConversionTests
                 Assert.Equal(250, Number(Main.txtCentimeter), 9)
                 Assert.Equal(8.2021, Number(Main.txtFoot), 4)
                 Assert.Equal(98.425, Number(Main.txtInch), 3)
+                Assert.Equal(1.367, Number(Main.txtFathom), 3)
                 Assert.Equal(8, Number(Main.txtFootInchesFeet))
                 Assert.Equal(2.4252, Number(Main.txtFootInchesInches), 4)
                 Ui.TypeInto(Main.txtFootInchesFeet, "5")
@@ -44,6 +45,7 @@ Public Class ConversionTests
                 Assert.Equal(3.785411784, Number(Main.txtLiter_dry), 9)
                 Assert.Equal(0.8327, Number(Main.txtGallon_im), 4)
                 Assert.Equal(1 / 42, Number(Main.txtOilBarrel_cu), 6)
+                Assert.Same(Main.lblUSCranberryBarrel_cu, Volume.Table.List(Volume.Table.FindIndex("USCranberryBarrel_cu")).LabelBox)
             End Sub)
     End Sub
 
@@ -85,6 +87,8 @@ Public Class ConversionTests
                 Dim Main = My.Forms.Main
                 Ui.TypeInto(Main.txtMinute, "1500.5")
                 Assert.Equal({"1", "1", "0", "30"}, {Main.txtYDHDay.Text, Main.txtYDHHour.Text, Main.txtYDHMinute.Text, Main.txtYDHSecond.Text})
+                Ui.TypeInto(Main.txtMinute, "-90.5")
+                Assert.Equal(New Double() {0, -1, -30, -30}, {Number(Main.txtYDHDay), Number(Main.txtYDHHour), Number(Main.txtYDHMinute), Number(Main.txtYDHSecond)})
                 Ui.TypeInto(Main.txtHour, "25")
                 Assert.Equal(1500, Number(Main.txtMinute), 9)
                 Ui.TypeInto(Main.txtFromNowFuter, Now.AddDays(7).ToString())
