@@ -30,28 +30,28 @@ Public Module Area
         With UnitConversionTool.Main
 
             'SquareMeter point
-            AddMeasureUnit(Table, "Are", "SquareMeter", 1 / (10 ^ 2), .txtAre, 1, "Are", "Ares", "a", .lblAre)
+            AddMeasureUnit(Table, "Are", "SquareMeter", 1 / (10 ^ 2), .txtAre, PMC.Process, "Are", "Ares", "a", .lblAre)
             ' One hectare is 10,000 m², so one square metre is 1/10^4 hectare.
-            AddMeasureUnit(Table, "Hectare", "SquareMeter", 1 / (10 ^ 4), .txtHectare, 1, "Hectare", "Hectares", "ha", .lblHectare)
-            AddMeasureUnit(Table, "SquareKilometre", "SquareMeter", 1 / (10 ^ 6), .txtSquareKilometre, 1, "Square Kilometre", "Square Kilometres", "km" & Def.Squared, .lblSquareKilometre, , True)
-            AddMeasureUnit(Table, "SquareMegametre", "SquareMeter", 1 / (10 ^ 12), .txtSquareMegametre, 1, "Square Megametre", "Square Megametres", "Mm" & Def.Squared, .lblSquareMegametre)
+            AddMeasureUnit(Table, "Hectare", "SquareMeter", 1 / (10 ^ 4), .txtHectare, PMC.Process, "Hectare", "Hectares", "ha", .lblHectare)
+            AddMeasureUnit(Table, "SquareKilometre", "SquareMeter", 1 / (10 ^ 6), .txtSquareKilometre, PMC.Process, "Square Kilometre", "Square Kilometres", "km" & Def.Squared, .lblSquareKilometre, , True)
+            AddMeasureUnit(Table, "SquareMegametre", "SquareMeter", 1 / (10 ^ 12), .txtSquareMegametre, PMC.Process, "Square Megametre", "Square Megametres", "Mm" & Def.Squared, .lblSquareMegametre)
 
             'Square Foot point
-            AddMeasureUnit(Table, "SquareFoot", "SquareFoot", 1, .txtSquareFoot, 1, "Square Foot", "Square Feet", "ft" & Def.Squared, .lblSquareFoot, , True)
+            AddMeasureUnit(Table, "SquareFoot", "SquareFoot", 1, .txtSquareFoot, PMC.Process, "Square Foot", "Square Feet", "ft" & Def.Squared, .lblSquareFoot, , True)
             ' Nine square feet make a square yard, so the factor is 1/9. SquareInch is smaller
             ' than its parent, so it takes 12^2 = 144 instead.
-            AddMeasureUnit(Table, "SquareYard", "SquareFoot", 1 / 9, .txtSquareYard, 1, "Square Yard", "Square Yards", "yd" & Def.Squared, .lblSquareYard)
+            AddMeasureUnit(Table, "SquareYard", "SquareFoot", 1 / 9, .txtSquareYard, PMC.Process, "Square Yard", "Square Yards", "yd" & Def.Squared, .lblSquareYard)
             ' A perch is 16.5 ft, and 16.5 ^ 2 = 272.25 ft².
-            AddMeasureUnit(Table, "SquarePerch", "SquareFoot", 1 / 272.25, .txtSquarePerch, 1, "Square Perch", "Square Perchs", "", .lblSquarePerch)
-            AddMeasureUnit(Table, "Acre", "SquareFoot", 1 / 43560, .txtAcre, 1, "Acre", "Acres", "", .lblAcre)
+            AddMeasureUnit(Table, "SquarePerch", "SquareFoot", 1 / 272.25, .txtSquarePerch, PMC.Process, "Square Perch", "Square Perchs", "", .lblSquarePerch)
+            AddMeasureUnit(Table, "Acre", "SquareFoot", 1 / 43560, .txtAcre, PMC.Process, "Acre", "Acres", "", .lblAcre)
             ' A mile is 5280 ft, and 5280 ^ 2 = 27,878,400 ft².
-            AddMeasureUnit(Table, "SquareMile", "SquareFoot", 1 / 27878400, .txtSquareMile, 1, "Square Mile", "SquareMiles", "mi" & Def.Squared, .lblSquareMile, , True)
+            AddMeasureUnit(Table, "SquareMile", "SquareFoot", 1 / 27878400, .txtSquareMile, PMC.Process, "Square Mile", "SquareMiles", "mi" & Def.Squared, .lblSquareMile, , True)
 
             'SquareMetre point
-            AddMeasureUnit(Table, "SquareMetre", "SquareMeter", 1, .txtSquareMetre, 1, "Square Metre", "Square Metre", "m" & Def.Squared, .lblSquareMetre, , True)
+            AddMeasureUnit(Table, "SquareMetre", "SquareMeter", 1, .txtSquareMetre, PMC.Process, "Square Metre", "Square Metre", "m" & Def.Squared, .lblSquareMetre, , True)
 
             'Square Inch point
-            AddMeasureUnit(Table, "SquareInch", "SquareFoot", 12 ^ 2, .txtSquareInch, 1, "Square Inch", "Square Inchs", "in" & Def.Squared, .lblSquareInch)
+            AddMeasureUnit(Table, "SquareInch", "SquareFoot", 12 ^ 2, .txtSquareInch, PMC.Process, "Square Inch", "Square Inchs", "in" & Def.Squared, .lblSquareInch)
 
         End With
 
@@ -82,17 +82,17 @@ Public Module Area
 
     Friend Sub PopulateFields(ByRef Master As MeasureUnitTable)
 
-        ' ProcessMethod 0 and 1 units are converted straight from their parent. Method 2 units are
-        ' filled in a second pass after them.
+        ' PreProcess and Process units are converted straight from their parent. PostProcess
+        ' units are filled in a second pass after them.
         For Each ListItem As MeasureUnit In Table.List
-            If ListItem.ProcessMethod = 0 Or ListItem.ProcessMethod = 1 Then
+            If ListItem.ProcessMethod = PMC.PreProcess Or ListItem.ProcessMethod = PMC.Process Then
                 PopulateField(ListItem, FromParent(Table, ListItem.Label, MasterData), "Dec")
             End If
         Next
 
         'For Those Units with a Special Routine
         For Each ListItem As MeasureUnit In Table.List
-            If ListItem.ProcessMethod = 2 Then
+            If ListItem.ProcessMethod = PMC.PostProcess Then
                 PopulatePostFields(ListItem, Master)
             End If
         Next
@@ -123,7 +123,7 @@ Public Module Area
     End Sub
 
     ''' <summary>
-    ''' Only the two foot-and-inches labels are handled. Any other method 2 unit is left as it is.
+    ''' Only the two foot-and-inches labels are handled. Any other PostProcess unit is left as it is.
     ''' </summary>
     Private Sub PopulatePostFields(ByRef Unit As MeasureUnit, ByRef MasterData As MeasureUnitTable)
 

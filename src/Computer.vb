@@ -17,22 +17,22 @@ Public Module Computer
 
         With UnitConversionTool.Main
 
-            AddMeasureUnit(Table, "Bit", "Bit", 1 / 1, .txtBit, 0, "Bit", "Bits", "", .lblBit)
-            AddMeasureUnit(Table, "Byte", "Bit", 1 / 8, .txtByte, 1, "Byte", "Bytes", "", .lblByte, , True)
+            AddMeasureUnit(Table, "Bit", "Bit", 1 / 1, .txtBit, PMC.PreProcess, "Bit", "Bits", "", .lblBit)
+            AddMeasureUnit(Table, "Byte", "Bit", 1 / 8, .txtByte, PMC.Process, "Byte", "Bytes", "", .lblByte, , True)
             ' Sizes are binary multiples: 1 kilobyte = 2^10 bytes = 2^13 bits, so one bit is
             ' 1/8192 kilobyte.
-            AddMeasureUnit(Table, "Kilobyte", "Bit", 1 / (2 ^ 13), .txtKilobyte, 1, "Kilobyte", "Kilobytes", "K", .lblKilobyte, , True)
-            AddMeasureUnit(Table, "Megabyte", "Bit", 1 / (2 ^ 23), .txtMegabyte, 1, "Megabyte", "Megabytes", "M", .lblMgabyte, , True)
-            AddMeasureUnit(Table, "Gigabyte", "Bit", 1 / (2 ^ 33), .txtGigabyte, 1, "Gigabyte", "Gigabytes", "G", .lblGigabyte)
-            AddMeasureUnit(Table, "Terabyte", "Bit", 1 / (2 ^ 43), .txtTerabyte, 1, "Terabyte", "Terabytes", "", .lblTerabyte)
+            AddMeasureUnit(Table, "Kilobyte", "Bit", 1 / (2 ^ 13), .txtKilobyte, PMC.Process, "Kilobyte", "Kilobytes", "K", .lblKilobyte, , True)
+            AddMeasureUnit(Table, "Megabyte", "Bit", 1 / (2 ^ 23), .txtMegabyte, PMC.Process, "Megabyte", "Megabytes", "M", .lblMgabyte, , True)
+            AddMeasureUnit(Table, "Gigabyte", "Bit", 1 / (2 ^ 33), .txtGigabyte, PMC.Process, "Gigabyte", "Gigabytes", "G", .lblGigabyte)
+            AddMeasureUnit(Table, "Terabyte", "Bit", 1 / (2 ^ 43), .txtTerabyte, PMC.Process, "Terabyte", "Terabytes", "", .lblTerabyte)
 
 
             ' All bases share factor 1 with Decimal. Only the output format chosen in
             ' PopulateFields differs.
-            AddMeasureUnit(Table, "Binary", "Decimal", 1 / 1, .txtBinary, 1, "Binary", "Binary", "", .lblBinary, , True)
-            AddMeasureUnit(Table, "Octidecimal", "Decimal", 1 / 1, .txtOctidecimal, 1, "Octidecimal", "Octidecimal", "", .lblOctidecimal)
-            AddMeasureUnit(Table, "Decimal", "Decimal", 1 / 1, .txtDecimal, 1, "Decimal", "Decimal", "", .lblDecimal, , True)
-            AddMeasureUnit(Table, "Hexidecimal", "Decimal", 1 / 1, .txtHexidecimal, 1, "Hexidecimal", "Hexidecimal", "", .lblHexidecimal)
+            AddMeasureUnit(Table, "Binary", "Decimal", 1 / 1, .txtBinary, PMC.Process, "Binary", "Binary", "", .lblBinary, , True)
+            AddMeasureUnit(Table, "Octidecimal", "Decimal", 1 / 1, .txtOctidecimal, PMC.Process, "Octidecimal", "Octidecimal", "", .lblOctidecimal)
+            AddMeasureUnit(Table, "Decimal", "Decimal", 1 / 1, .txtDecimal, PMC.Process, "Decimal", "Decimal", "", .lblDecimal, , True)
+            AddMeasureUnit(Table, "Hexidecimal", "Decimal", 1 / 1, .txtHexidecimal, PMC.Process, "Hexidecimal", "Hexidecimal", "", .lblHexidecimal)
 
         End With
 
@@ -86,7 +86,7 @@ Public Module Computer
     Friend Sub PopulateFields(ByRef Master As MeasureUnitTable)
 
         For Each ListItem As MeasureUnit In Table.List
-            If ListItem.ProcessMethod = 0 Or ListItem.ProcessMethod = 1 Then
+            If ListItem.ProcessMethod = PMC.PreProcess Or ListItem.ProcessMethod = PMC.Process Then
                 ' The label picks the display base, so a base unit under any other label falls
                 ' back to decimal.
                 Select Case ListItem.Label

@@ -33,13 +33,13 @@ Public Module Custom
         With UnitConversionTool.Main
 
             'Management of Input
-            AddMeasureUnit(Table, "CustRatio1", "CustRatio1", 1, .txtCustRatio1, 1, "Ratio 1", "Ratio 1", "", .lblCustRatio1, , True)
+            AddMeasureUnit(Table, "CustRatio1", "CustRatio1", 1, .txtCustRatio1, PMC.Process, "Ratio 1", "Ratio 1", "", .lblCustRatio1, , True)
             ' Every unit is its own parent with factor 1, so ToParent stores the typed value as
             ' is. The link between the values comes only from CrossConvert.
-            AddMeasureUnit(Table, "CustRatio2", "CustRatio2", 1, .txtCustRatio2, 1, "Ratio 2", "Ratio 2", "", .lblCustRatio2, , True)
+            AddMeasureUnit(Table, "CustRatio2", "CustRatio2", 1, .txtCustRatio2, PMC.Process, "Ratio 2", "Ratio 2", "", .lblCustRatio2, , True)
 
-            AddMeasureUnit(Table, "CustValue1", "CustValue1", 1, .txtCustValue1, 1, "Value 1", "Value 1", "", .lblCustValue1)
-            AddMeasureUnit(Table, "CustValue2", "CustValue2", 1, .txtCustValue2, 1, "Value 2", "Value 2", "", .lblCustValue2)
+            AddMeasureUnit(Table, "CustValue1", "CustValue1", 1, .txtCustValue1, PMC.Process, "Value 1", "Value 1", "", .lblCustValue1)
+            AddMeasureUnit(Table, "CustValue2", "CustValue2", 1, .txtCustValue2, PMC.Process, "Value 2", "Value 2", "", .lblCustValue2)
 
 
             ' The saved ratios are kept as strings in the settings. They are parsed here, then
@@ -81,14 +81,14 @@ Public Module Custom
     Friend Sub PopulateFields(ByRef Master As MeasureUnitTable)
 
         For Each ListItem As MeasureUnit In Table.List
-            If ListItem.ProcessMethod = 0 Or ListItem.ProcessMethod = 1 Then
+            If ListItem.ProcessMethod = PMC.PreProcess Or ListItem.ProcessMethod = PMC.Process Then
                 PopulateField(ListItem, FromParent(Table, ListItem.Label, MasterData), "Dec")
             End If
         Next
 
         'For Those Units with a Special Routine
         For Each ListItem As MeasureUnit In Table.List
-            If ListItem.ProcessMethod = 2 Then
+            If ListItem.ProcessMethod = PMC.PostProcess Then
                 PopulatePostFields(ListItem, Master)
             End If
         Next
@@ -128,7 +128,7 @@ Public Module Custom
     End Sub
 
     ''' <summary>
-    ''' Every unit here is added with ProcessMethod 1, so the second pass in PopulateFields never
+    ''' Every unit here is added with PMC.Process, so the second pass in PopulateFields never
     ''' calls this.
     ''' </summary>
     Private Sub PopulatePostFields(ByRef Unit As MeasureUnit, ByRef MasterData As MeasureUnitTable)

@@ -28,26 +28,27 @@ Public Module Length
 #Region "Initialize Data"
     ''' <summary>
     ''' The factor is how many of the unit make one parent, e.g. 1 m = 1000 mm and 1 ft = 1/3 yd.
-    ''' ProcessMethod 0 marks a parent, 1 a unit derived from it, and 2 the feet-and-inches pair.
-    ''' That pair's factor 0 and parent "FootInches" keep it out of the table conversion.
+    ''' PMC.PreProcess marks a parent, Process a unit derived from it, and PostProcess the
+    ''' feet-and-inches pair. That pair's factor 0 and parent "FootInches" keep it out of the table
+    ''' conversion.
     ''' </summary>
     Friend Sub Initialize()
-        AddMeasureUnit(Table, "Milimeter", "Meter", 1000, Main.txtMilimeter, 1, "Milimeter", "Milimeters", "mm", Main.lblMillimeter, "", True) ' -- Milimeter
-        AddMeasureUnit(Table, "Centimeter", "Meter", 100, Main.txtCentimeter, 1, "Centimeter", "Centimeters", "cm", Main.lblCentimeter, "", True) ' -- Centimeter
-        AddMeasureUnit(Table, "Meter", "Meter", 1, Main.txtMeter, 0, "Meter", "Meters", "m", Main.lblMeter, "", True) ' -- Meter
-        AddMeasureUnit(Table, "Kilometer", "Meter", 1 / 1000.0#, Main.txtKilometer, 1, "Kilometer", "Kilometer", "km", Main.lblKilometer, "", True) ' -- Kilometer
-        AddMeasureUnit(Table, "Foot", "Foot", 1, Main.txtFoot, 0, "Foot", "Feet", "ft", Main.lblFoot, "", True) ' -- Foot
-        AddMeasureUnit(Table, "Inch", "Foot", Foot2InchFact, Main.txtInch, 1, "Inch", "Inches", "in", Main.lblInch, "", True) ' -- Inches
-        AddMeasureUnit(Table, "Yard", "Foot", 1 / 3.0#, Main.txtYard, 1, "Yard", "Yards", "yd", Main.lblYard, "", True) ' -- Yards
-        AddMeasureUnit(Table, "Mile", "Foot", 1 / 5280.0#, Main.txtMile, 1, "Mile", "Miles", "mi", Main.lblMile, "", True) ' -- Mile
-        AddMeasureUnit(Table, "AU", "Meter", 1 / 149600000000.0#, Main.txtAU, 1, "AU", "AUs", "", Main.lblAU, "", False) ' -- Au
-        AddMeasureUnit(Table, "LightYear", "Meter", 1 / 9461000000000000.0#, Main.txtLightYear, 1, "Light Year", "Light Years", "", Main.lblLightYear, "", False) ' -- Light Year
-        AddMeasureUnit(Table, "Thou", "Foot", 12000, Main.txtThou, 1, "Thou", "Thous", "mil", Main.lblThou, "", False) ' -- Thou
-        AddMeasureUnit(Table, "Furlong", "Foot", 1 / 660.0#, Main.txtFurlong, 1, "Furlong", "Furlongs", "", Main.lblFurlong, "", False) ' -- Furlong
-        AddMeasureUnit(Table, "League", "Foot", 1 / 15840.0#, Main.txtLeague, 1, "League", "Leagues", "", Main.lblLeague, "", False) ' -- League
-        AddMeasureUnit(Table, "Fathom", "Foot", 1 / 6.0#, Main.txtFathom, 1, "Fathom", "Fathoms", "", Main.lblFathom, "", False) ' -- Fathom
-        AddMeasureUnit(Table, "FootInchesFeet", "FootInches", 0, Main.txtFootInchesFeet, 2, "Foot", "Feet", "", Main.lblFootInchesFeet, "FootInches", False) ' -- FootInchesFeet
-        AddMeasureUnit(Table, "FootInchesInches", "FootInches", 0, Main.txtFootInchesInches, 2, "Inch", "Inches", "", Main.lblFootInchesInches, "FootInches", False) ' -- FootInchesInches
+        AddMeasureUnit(Table, "Milimeter", "Meter", 1000, Main.txtMilimeter, PMC.Process, "Milimeter", "Milimeters", "mm", Main.lblMillimeter, "", True) ' -- Milimeter
+        AddMeasureUnit(Table, "Centimeter", "Meter", 100, Main.txtCentimeter, PMC.Process, "Centimeter", "Centimeters", "cm", Main.lblCentimeter, "", True) ' -- Centimeter
+        AddMeasureUnit(Table, "Meter", "Meter", 1, Main.txtMeter, PMC.PreProcess, "Meter", "Meters", "m", Main.lblMeter, "", True) ' -- Meter
+        AddMeasureUnit(Table, "Kilometer", "Meter", 1 / 1000.0#, Main.txtKilometer, PMC.Process, "Kilometer", "Kilometer", "km", Main.lblKilometer, "", True) ' -- Kilometer
+        AddMeasureUnit(Table, "Foot", "Foot", 1, Main.txtFoot, PMC.PreProcess, "Foot", "Feet", "ft", Main.lblFoot, "", True) ' -- Foot
+        AddMeasureUnit(Table, "Inch", "Foot", Foot2InchFact, Main.txtInch, PMC.Process, "Inch", "Inches", "in", Main.lblInch, "", True) ' -- Inches
+        AddMeasureUnit(Table, "Yard", "Foot", 1 / 3.0#, Main.txtYard, PMC.Process, "Yard", "Yards", "yd", Main.lblYard, "", True) ' -- Yards
+        AddMeasureUnit(Table, "Mile", "Foot", 1 / 5280.0#, Main.txtMile, PMC.Process, "Mile", "Miles", "mi", Main.lblMile, "", True) ' -- Mile
+        AddMeasureUnit(Table, "AU", "Meter", 1 / 149600000000.0#, Main.txtAU, PMC.Process, "AU", "AUs", "", Main.lblAU, "", False) ' -- Au
+        AddMeasureUnit(Table, "LightYear", "Meter", 1 / 9461000000000000.0#, Main.txtLightYear, PMC.Process, "Light Year", "Light Years", "", Main.lblLightYear, "", False) ' -- Light Year
+        AddMeasureUnit(Table, "Thou", "Foot", 12000, Main.txtThou, PMC.Process, "Thou", "Thous", "mil", Main.lblThou, "", False) ' -- Thou
+        AddMeasureUnit(Table, "Furlong", "Foot", 1 / 660.0#, Main.txtFurlong, PMC.Process, "Furlong", "Furlongs", "", Main.lblFurlong, "", False) ' -- Furlong
+        AddMeasureUnit(Table, "League", "Foot", 1 / 15840.0#, Main.txtLeague, PMC.Process, "League", "Leagues", "", Main.lblLeague, "", False) ' -- League
+        AddMeasureUnit(Table, "Fathom", "Foot", 1 / 6.0#, Main.txtFathom, PMC.Process, "Fathom", "Fathoms", "", Main.lblFathom, "", False) ' -- Fathom
+        AddMeasureUnit(Table, "FootInchesFeet", "FootInches", 0, Main.txtFootInchesFeet, PMC.PostProcess, "Foot", "Feet", "", Main.lblFootInchesFeet, "FootInches", False) ' -- FootInchesFeet
+        AddMeasureUnit(Table, "FootInchesInches", "FootInches", 0, Main.txtFootInchesInches, PMC.PostProcess, "Inch", "Inches", "", Main.lblFootInchesInches, "FootInches", False) ' -- FootInchesInches
     End Sub
 #End Region
 #Region "Process Text"
@@ -72,12 +73,12 @@ Public Module Length
 #Region "Populate Fields"
     Friend Sub PopulateFields(ByRef Master As MeasureUnitTable) ' -- Length
         ' Calculate all values and populate fields
-        For Each lenunit As MeasureUnit In Table.List.Where(Function(itm) itm.ProcessMethod = 0 Or itm.ProcessMethod = 1)
+        For Each lenunit As MeasureUnit In Table.List.Where(Function(itm) itm.ProcessMethod = PMC.PreProcess Or itm.ProcessMethod = PMC.Process)
             PopulateField(lenunit, FromParent(Table, lenunit.Label, MasterData), "Dec")
         Next
         ' These fields come after the table units because they show the module values set by
         ' CrossConvert, not table values.
-        For Each lenunit As MeasureUnit In Table.List.Where(Function(itm) itm.ProcessMethod = 2)
+        For Each lenunit As MeasureUnit In Table.List.Where(Function(itm) itm.ProcessMethod = PMC.PostProcess)
             PopulatePostFields(lenunit, Master)
         Next
     End Sub

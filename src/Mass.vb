@@ -24,14 +24,14 @@ Public Module Mass
     ''' stone.
     ''' </summary>
     Friend Sub Initialize()
-        AddMeasureUnit(Table, "Gram", "Gram", 1, Main.txtGram, 0, "Gram", "Grams", "g", Main.lblGram, "", False) ' -- Gram
-        AddMeasureUnit(Table, "Kilogram", "Gram", 0.001, Main.txtKilogram, 1, "Kilogram", "Kilograms", "kg", Main.lblKilogram, "", True) ' -- Kilogram
-        AddMeasureUnit(Table, "MetricTon", "Gram", 0.000001, Main.txtMetricTon, 1, "Metric Ton", "Metric Tons", "tonne", Main.lblMetricTon, "", False) ' -- tonne
-        AddMeasureUnit(Table, "Pound", "Pound", 1, Main.txtPound, 0, "Pound", "Pounds", "lb", Main.lblPound, "", True) ' -- Pound
-        AddMeasureUnit(Table, "Ounce", "Pound", 16, Main.txtOunce, 1, "Ounce", "Ounces", "oz", Main.lblOunce, "", False) ' -- Ounce
-        AddMeasureUnit(Table, "ShortTon", "Pound", 0.0005, Main.txtShortTon, 1, "Short Ton", "Short Tons", "", Main.lblShortTon, "", False) ' -- Short Ton
-        AddMeasureUnit(Table, "LongTon", "Pound", 0.0004464285714285714, Main.txtLongTon, 1, "Long Ton", "Long Tons", "t", Main.lblLongTon, "", False) ' -- Long Ton
-        AddMeasureUnit(Table, "Stone", "Pound", 0.07142857142857142, Main.txtStone, 1, "Stone", "Stones", "st", Main.lblStone, "", False) ' -- Stone
+        AddMeasureUnit(Table, "Gram", "Gram", 1, Main.txtGram, PMC.PreProcess, "Gram", "Grams", "g", Main.lblGram, "", False) ' -- Gram
+        AddMeasureUnit(Table, "Kilogram", "Gram", 0.001, Main.txtKilogram, PMC.Process, "Kilogram", "Kilograms", "kg", Main.lblKilogram, "", True) ' -- Kilogram
+        AddMeasureUnit(Table, "MetricTon", "Gram", 0.000001, Main.txtMetricTon, PMC.Process, "Metric Ton", "Metric Tons", "tonne", Main.lblMetricTon, "", False) ' -- tonne
+        AddMeasureUnit(Table, "Pound", "Pound", 1, Main.txtPound, PMC.PreProcess, "Pound", "Pounds", "lb", Main.lblPound, "", True) ' -- Pound
+        AddMeasureUnit(Table, "Ounce", "Pound", 16, Main.txtOunce, PMC.Process, "Ounce", "Ounces", "oz", Main.lblOunce, "", False) ' -- Ounce
+        AddMeasureUnit(Table, "ShortTon", "Pound", 0.0005, Main.txtShortTon, PMC.Process, "Short Ton", "Short Tons", "", Main.lblShortTon, "", False) ' -- Short Ton
+        AddMeasureUnit(Table, "LongTon", "Pound", 0.0004464285714285714, Main.txtLongTon, PMC.Process, "Long Ton", "Long Tons", "t", Main.lblLongTon, "", False) ' -- Long Ton
+        AddMeasureUnit(Table, "Stone", "Pound", 0.07142857142857142, Main.txtStone, PMC.Process, "Stone", "Stones", "st", Main.lblStone, "", False) ' -- Stone
     End Sub
 #End Region
 #Region "Process Text"
@@ -55,10 +55,10 @@ Public Module Mass
 #Region "Populate Fields"
     Friend Sub PopulateFields(ByRef Master As MeasureUnitTable) ' -- Mass
         ' Calculate all values and populate fields
-        For Each massUnit As MeasureUnit In Table.List.Where(Function(itm) itm.ProcessMethod = 0 Or itm.ProcessMethod = 1)
+        For Each massUnit As MeasureUnit In Table.List.Where(Function(itm) itm.ProcessMethod = PMC.PreProcess Or itm.ProcessMethod = PMC.Process)
             PopulateField(massUnit, FromParent(Table, massUnit.Label, MasterData), "Dec")
         Next
-        For Each massUnit As MeasureUnit In Table.List.Where(Function(itm) itm.ProcessMethod = 2)
+        For Each massUnit As MeasureUnit In Table.List.Where(Function(itm) itm.ProcessMethod = PMC.PostProcess)
         Next
     End Sub
 #End Region

@@ -15,10 +15,10 @@ Public Module Temperature
 
 #Region "Initialize"
     Friend Sub Initialize()
-        AddMeasureUnit(Table, "Celsius", "Celsius", 1, Main.txtCelsius, 0, "Celsius", "Celsius", "C", Main.lblCelsius, , True)
-        AddMeasureUnit(Table, "Kelvin", "Kelvin", 1, Main.txtKelvin, 0, "Kelvin", "Kelvin", "K", Main.lblKelvin)
-        AddMeasureUnit(Table, "Fahrenheit", "Fahrenheit", 1, Main.txtFahrenheit, 0, "Fahrenheit", "Fahrenheit", "F", Main.lblFahrenheit, , True)
-        AddMeasureUnit(Table, "Rankine", "Rankine", 1, Main.txtRankine, 0, "Rankine", "Rankine", "R", Main.lblRankine)
+        AddMeasureUnit(Table, "Celsius", "Celsius", 1, Main.txtCelsius, PMC.PreProcess, "Celsius", "Celsius", "C", Main.lblCelsius, , True)
+        AddMeasureUnit(Table, "Kelvin", "Kelvin", 1, Main.txtKelvin, PMC.PreProcess, "Kelvin", "Kelvin", "K", Main.lblKelvin)
+        AddMeasureUnit(Table, "Fahrenheit", "Fahrenheit", 1, Main.txtFahrenheit, PMC.PreProcess, "Fahrenheit", "Fahrenheit", "F", Main.lblFahrenheit, , True)
+        AddMeasureUnit(Table, "Rankine", "Rankine", 1, Main.txtRankine, PMC.PreProcess, "Rankine", "Rankine", "R", Main.lblRankine)
     End Sub
 #End Region '/Initialize
 #Region "Text Processing"
@@ -41,13 +41,13 @@ Public Module Temperature
 #Region "Populate"
     Friend Sub PopulateFields(ByRef Master As MeasureUnitTable)
         For Each MeasureUnit In Table.List
-            ' Only ProcessMethod 0 and 1 rows are filled from the table here.
-            If MeasureUnit.ProcessMethod = 0 Or MeasureUnit.ProcessMethod = 1 Then
+            ' Only PreProcess and Process rows are filled from the table here.
+            If MeasureUnit.ProcessMethod = PMC.PreProcess Or MeasureUnit.ProcessMethod = PMC.Process Then
                 PopulateField(MeasureUnit, FromParent(Table, MeasureUnit.Label, MasterData), "Dec")
             End If
         Next MeasureUnit
         For Each MeasureUnit In Table.List
-            If MeasureUnit.ProcessMethod = 2 Then
+            If MeasureUnit.ProcessMethod = PMC.PostProcess Then
             End If
         Next MeasureUnit
     End Sub

@@ -24,30 +24,30 @@ Public Module Time
 #Region "Initialize"
     Friend Sub Initialize()
         AddMeasureUnit(Table, "Milisecond", "Minute", 60000,
-                       Main.txtMilisecond, 1, "Milisecond", "Miliseconds", "",
+                       Main.txtMilisecond, PMC.Process, "Milisecond", "Miliseconds", "",
                        Main.lblMillisecond)
-        AddMeasureUnit(Table, "Second", "Minute", 60, Main.txtSecond, 1, "Second", "Seconds", "s",
+        AddMeasureUnit(Table, "Second", "Minute", 60, Main.txtSecond, PMC.Process, "Second", "Seconds", "s",
                        Main.lblSecond, , True)
-        AddMeasureUnit(Table, "Minute", "Minute", 1, Main.txtMinute, 0, "Minute", "Minutes", , Main.lblMinute, , True)
+        AddMeasureUnit(Table, "Minute", "Minute", 1, Main.txtMinute, PMC.PreProcess, "Minute", "Minutes", , Main.lblMinute, , True)
         ' Minute is the parent unit, and each factor is units per minute. Hour is 1/60, Day is
         ' 1/1440 and Week is 1/10080.
-        AddMeasureUnit(Table, "Hour", "Minute", 0.016666666666666666, Main.txtHour, 1, "Hour", "Hours", , Main.lblHour, , True)
-        AddMeasureUnit(Table, "Day", "Minute", 0.0006944444444444445, Main.txtDay, 1, "Day", "Days", , Main.lblDay, , True)
-        AddMeasureUnit(Table, "Week", "Minute", 9.92063492063492E-05, Main.txtWeek, 1, "Week", "Weeks", , Main.lblWeek)
+        AddMeasureUnit(Table, "Hour", "Minute", 0.016666666666666666, Main.txtHour, PMC.Process, "Hour", "Hours", , Main.lblHour, , True)
+        AddMeasureUnit(Table, "Day", "Minute", 0.0006944444444444445, Main.txtDay, PMC.Process, "Day", "Days", , Main.lblDay, , True)
+        AddMeasureUnit(Table, "Week", "Minute", 9.92063492063492E-05, Main.txtWeek, PMC.Process, "Week", "Weeks", , Main.lblWeek)
         ' Year is 1/(1440 * 365.2425) = 1/525949.2, which is about 1.9013E-06. Decade and Century
         ' divide this by 10 and 100.
-        AddMeasureUnit(Table, "Year", "Minute", 1.901324310408686E-06, Main.txtYear, 1, "Year", "Years", , Main.lblYear)
-        AddMeasureUnit(Table, "Decade", "Minute", 1.901324310408686E-07, Main.txtDecade, 1, "Decade", "Decades", , Main.lblDecade)
-        AddMeasureUnit(Table, "Century", "Minute", 1.901324310408686E-08, Main.txtCentury, 1, "Century", "Centuries", , Main.lblCentury)
+        AddMeasureUnit(Table, "Year", "Minute", 1.901324310408686E-06, Main.txtYear, PMC.Process, "Year", "Years", , Main.lblYear)
+        AddMeasureUnit(Table, "Decade", "Minute", 1.901324310408686E-07, Main.txtDecade, PMC.Process, "Decade", "Decades", , Main.lblDecade)
+        AddMeasureUnit(Table, "Century", "Minute", 1.901324310408686E-08, Main.txtCentury, PMC.Process, "Century", "Centuries", , Main.lblCentury)
 
-        AddMeasureUnit(Table, "YDHDay", "YDH", 0, Main.txtYDHDay, 2, "Day", "Days", , Main.lblYDHDay, "YDH", True)
-        AddMeasureUnit(Table, "YDHHour", "YDH", 0, Main.txtYDHHour, 2, "Hour", "Hours", , Main.lblYDHHour, "YDH", True)
-        AddMeasureUnit(Table, "YDHMinute", "YDH", 0, Main.txtYDHMinute, 2, "Minute", "Minutes", , Main.lblYDHMinute, "YDH", True)
-        AddMeasureUnit(Table, "YDHSecond", "YDH", 0, Main.txtYDHSecond, 2, "Second", "Seconds", , Main.lblYDHSecond, "YDH", True)
-        AddMeasureUnit(Table, "YDHMillisecond", "YDH", 0, Main.txtYDHMillisecond, 2, "Millisecond", "Milliseconds", , Main.lblYDHMillisecond, "YDH")
+        AddMeasureUnit(Table, "YDHDay", "YDH", 0, Main.txtYDHDay, PMC.PostProcess, "Day", "Days", , Main.lblYDHDay, "YDH", True)
+        AddMeasureUnit(Table, "YDHHour", "YDH", 0, Main.txtYDHHour, PMC.PostProcess, "Hour", "Hours", , Main.lblYDHHour, "YDH", True)
+        AddMeasureUnit(Table, "YDHMinute", "YDH", 0, Main.txtYDHMinute, PMC.PostProcess, "Minute", "Minutes", , Main.lblYDHMinute, "YDH", True)
+        AddMeasureUnit(Table, "YDHSecond", "YDH", 0, Main.txtYDHSecond, PMC.PostProcess, "Second", "Seconds", , Main.lblYDHSecond, "YDH", True)
+        AddMeasureUnit(Table, "YDHMillisecond", "YDH", 0, Main.txtYDHMillisecond, PMC.PostProcess, "Millisecond", "Milliseconds", , Main.lblYDHMillisecond, "YDH")
 
-        AddMeasureUnit(Table, "FromNowFuture", "FromNow", 0, Main.txtFromNowFuter, 2, "Futer", "Futer", , Main.lblFromNowFuter)
-        AddMeasureUnit(Table, "FromNowPast", "FromNow", 0, Main.txtFromNowPast, 2, "Past", "Past", , Main.lblFromNowPast)
+        AddMeasureUnit(Table, "FromNowFuture", "FromNow", 0, Main.txtFromNowFuter, PMC.PostProcess, "Futer", "Futer", , Main.lblFromNowFuter)
+        AddMeasureUnit(Table, "FromNowPast", "FromNow", 0, Main.txtFromNowPast, PMC.PostProcess, "Past", "Past", , Main.lblFromNowPast)
     End Sub '/Initialize
 #End Region
 #Region "Text Processing"
@@ -67,12 +67,12 @@ Public Module Time
 #Region "Populate Fields"
     Friend Sub PopulateFields(ByRef Master As MeasureUnitTable)
         For Each MeasureUnit In Table.List
-            If MeasureUnit.ProcessMethod = 0 Or MeasureUnit.ProcessMethod = 1 Then
+            If MeasureUnit.ProcessMethod = PMC.PreProcess Or MeasureUnit.ProcessMethod = PMC.Process Then
                 PopulateField(MeasureUnit, FromParent(Table, MeasureUnit.Label, MasterData), "Dec")
             End If
         Next MeasureUnit
         For Each MeasureUnit In Table.List
-            If MeasureUnit.ProcessMethod = 2 Then
+            If MeasureUnit.ProcessMethod = PMC.PostProcess Then
                 PopulatePostFields(MeasureUnit, Master)
             End If
         Next MeasureUnit

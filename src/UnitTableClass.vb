@@ -33,13 +33,4 @@ Friend Class MeasureUnit
     Friend ProcessMethod As Integer = PMC.PreProcess
     Friend LinkID As String = ""
 
-    ''' <summary>
-    ''' The names of PMC's values: NTR = PreProcess, STR = Process, CROSS_CONVERT = PostProcess.
-    ''' </summary>
-    Friend Enum MU_PROCESS_METHOD
-        NTR = PMC.PreProcess
-        STR = PMC.Process
-        CROSS_CONVERT = PMC.PostProcess
-    End Enum
-
 End Class

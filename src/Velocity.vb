@@ -19,28 +19,28 @@ Public Module Velocity
     Friend Sub Initialize()
         ' Each factor is how many of the unit equal one base unit, e.g. 1 m/hr = 0.001 km/hr = 100
         ' cm/hr.
-        Call AddMeasureUnit(Table, "KilometersPerHour", "MetersPerHour", 0.001, Main.txtKilometersPerHour, 1, "Kilometer/ Hour", "Kilometers / Hour", "km/hr", Main.lblKilometersPerHour, "", True)
-        Call AddMeasureUnit(Table, "MetersPerHour", "MetersPerHour", 1, Main.txtMetersPerHour, 1, "Meter / Hour", "Meters / Hour", "m/hr", Main.lblMetersPerHour, "", False)
-        Call AddMeasureUnit(Table, "CentimetersPerHour", "MetersPerHour", 100, Main.txtCentimetersPerHour, 1, "Centimeter / Hour", "Centimeters / Hour", "cm/hr", Main.lblCentimetersPerHour, "", False)
-        Call AddMeasureUnit(Table, "MilimetersPerHour", "MetersPerHour", 1000, Main.txtMilimetersPerHour, 1, "Milimeter / Hour", "Milimeters / Hour", "mm/hr", Main.lblMilimetersPerHour, "", False)
+        Call AddMeasureUnit(Table, "KilometersPerHour", "MetersPerHour", 0.001, Main.txtKilometersPerHour, PMC.Process, "Kilometer/ Hour", "Kilometers / Hour", "km/hr", Main.lblKilometersPerHour, "", True)
+        Call AddMeasureUnit(Table, "MetersPerHour", "MetersPerHour", 1, Main.txtMetersPerHour, PMC.Process, "Meter / Hour", "Meters / Hour", "m/hr", Main.lblMetersPerHour, "", False)
+        Call AddMeasureUnit(Table, "CentimetersPerHour", "MetersPerHour", 100, Main.txtCentimetersPerHour, PMC.Process, "Centimeter / Hour", "Centimeters / Hour", "cm/hr", Main.lblCentimetersPerHour, "", False)
+        Call AddMeasureUnit(Table, "MilimetersPerHour", "MetersPerHour", 1000, Main.txtMilimetersPerHour, PMC.Process, "Milimeter / Hour", "Milimeters / Hour", "mm/hr", Main.lblMilimetersPerHour, "", False)
         ' One base unit divided by 3600 s and 1000 m gives 2.78e-7 km/s.
-        Call AddMeasureUnit(Table, "KilometersPerSec", "MetersPerHour", 2.777777777777777777777778 * (10 ^ -7), Main.txtKilometersPerSec, 1, "Kilometer / Sec", "Kilometers / Sec", "km/s", Main.lblKilometersPerSec, "", False)
-        Call AddMeasureUnit(Table, "MetersPerSec", "MetersPerHour", Hours2Seconds, Main.txtMetersPerSec, 1, "Meter / Sec", "Meters / Sec", "m/s", Main.lblMetersPerSec, "", True)
-        Call AddMeasureUnit(Table, "CentimetersPerSec", "MetersPerHour", 0.02777777777777777777777778, Main.txtCentimetersPerSec, 1, "Centimeter / Sec", "Centimeters / Sec", "cm/s", Main.lblCentimetersPerSec, "", False)
-        Call AddMeasureUnit(Table, "MilimetersPerSec", "MetersPerHour", 0.2777777777777777777777778, Main.txtMilimetersPerSec, 1, "Milimeter / Sec", "Milimeters / Sec", "mm/s", Main.lblMilimetersPerSec, "", False)
-        Call AddMeasureUnit(Table, "InchPerHour", "FootPerHour", 12, Main.txtInchPerHour, 1, "Inch / Hour", "Inchs / Hour", "in/hr", Main.lblInchPerHour, "", False)
-        Call AddMeasureUnit(Table, "FootPerHour", "FootPerHour", 1, Main.txtFootPerHour, 1, "Foot / Hour", "Feet / Hour", "ft/hr", Main.lblFootPerHour, "", False)
-        Call AddMeasureUnit(Table, "YardPerHour", "FootPerHour", 1 / 3, Main.txtYardPerHour, 1, "Yard / Hour", "Yards / Hour", "yd/hr", Main.lblYardPerHour, "", False)
+        Call AddMeasureUnit(Table, "KilometersPerSec", "MetersPerHour", 2.777777777777777777777778 * (10 ^ -7), Main.txtKilometersPerSec, PMC.Process, "Kilometer / Sec", "Kilometers / Sec", "km/s", Main.lblKilometersPerSec, "", False)
+        Call AddMeasureUnit(Table, "MetersPerSec", "MetersPerHour", Hours2Seconds, Main.txtMetersPerSec, PMC.Process, "Meter / Sec", "Meters / Sec", "m/s", Main.lblMetersPerSec, "", True)
+        Call AddMeasureUnit(Table, "CentimetersPerSec", "MetersPerHour", 0.02777777777777777777777778, Main.txtCentimetersPerSec, PMC.Process, "Centimeter / Sec", "Centimeters / Sec", "cm/s", Main.lblCentimetersPerSec, "", False)
+        Call AddMeasureUnit(Table, "MilimetersPerSec", "MetersPerHour", 0.2777777777777777777777778, Main.txtMilimetersPerSec, PMC.Process, "Milimeter / Sec", "Milimeters / Sec", "mm/s", Main.lblMilimetersPerSec, "", False)
+        Call AddMeasureUnit(Table, "InchPerHour", "FootPerHour", 12, Main.txtInchPerHour, PMC.Process, "Inch / Hour", "Inchs / Hour", "in/hr", Main.lblInchPerHour, "", False)
+        Call AddMeasureUnit(Table, "FootPerHour", "FootPerHour", 1, Main.txtFootPerHour, PMC.Process, "Foot / Hour", "Feet / Hour", "ft/hr", Main.lblFootPerHour, "", False)
+        Call AddMeasureUnit(Table, "YardPerHour", "FootPerHour", 1 / 3, Main.txtYardPerHour, PMC.Process, "Yard / Hour", "Yards / Hour", "yd/hr", Main.lblYardPerHour, "", False)
         ' A mile is 5280 ft, so 1 ft/hr = 1/5280 = 1.894e-4 mi/hr.
-        Call AddMeasureUnit(Table, "MilesPerHour", "FootPerHour", 1.893939393939394 * (10 ^ -4), Main.txtMilePerHour, 1, "Mile / Hour", "Miles / Hour", "mi/hr", Main.lblMilePerHour, "", True)
-        Call AddMeasureUnit(Table, "InchPerSec", "FootPerHour", 3.333333333333333333333333 / 1000, Main.txtInchPerSec, 1, "Inch / Sec", "Inchs / Sec", "in/s", Main.lblInchPerSec, "", False)
-        Call AddMeasureUnit(Table, "FootPerSec", "FootPerHour", Hours2Seconds, Main.txtFootPerSec, 1, "Foot / Sec", "Feet / Sec", "ft/s", Main.lblFootPerSec, "", True)
-        Call AddMeasureUnit(Table, "YardPerSec", "FootPerHour", 9.259259259259259259259259 / (10 ^ 5), Main.txtYardPerSec, 1, "Yard / Sec", "Yards / Sec", "yd/s", Main.lblYardPerSec, "", False)
-        Call AddMeasureUnit(Table, "MilePerSec", "FootPerHour", 5.260942760942760942760942 * (10 ^ -8), Main.txtMilePerSec, 1, "Mile / Sec", "Miles / Sec", "mi/s", Main.lblMilePerSec, "", False)
+        Call AddMeasureUnit(Table, "MilesPerHour", "FootPerHour", 1.893939393939394 * (10 ^ -4), Main.txtMilePerHour, PMC.Process, "Mile / Hour", "Miles / Hour", "mi/hr", Main.lblMilePerHour, "", True)
+        Call AddMeasureUnit(Table, "InchPerSec", "FootPerHour", 3.333333333333333333333333 / 1000, Main.txtInchPerSec, PMC.Process, "Inch / Sec", "Inchs / Sec", "in/s", Main.lblInchPerSec, "", False)
+        Call AddMeasureUnit(Table, "FootPerSec", "FootPerHour", Hours2Seconds, Main.txtFootPerSec, PMC.Process, "Foot / Sec", "Feet / Sec", "ft/s", Main.lblFootPerSec, "", True)
+        Call AddMeasureUnit(Table, "YardPerSec", "FootPerHour", 9.259259259259259259259259 / (10 ^ 5), Main.txtYardPerSec, PMC.Process, "Yard / Sec", "Yards / Sec", "yd/s", Main.lblYardPerSec, "", False)
+        Call AddMeasureUnit(Table, "MilePerSec", "FootPerHour", 5.260942760942760942760942 * (10 ^ -8), Main.txtMilePerSec, PMC.Process, "Mile / Sec", "Miles / Sec", "mi/s", Main.lblMilePerSec, "", False)
         ' Light travels 299792458 m/s, so 1 m/hr = 1/3600/299792458 = 9.27e-13 times that speed.
-        Call AddMeasureUnit(Table, "TheSpeedOfLight", "MetersPerHour", 9.265669311059779 * (10 ^ -13), Main.txtLightSpeed, 1, "Times the Speed Of Light", "Times The Speed Of Light", "", Main.lblLightSpeed, "", True)
+        Call AddMeasureUnit(Table, "TheSpeedOfLight", "MetersPerHour", 9.265669311059779 * (10 ^ -13), Main.txtLightSpeed, PMC.Process, "Times the Speed Of Light", "Times The Speed Of Light", "", Main.lblLightSpeed, "", True)
         ' A nautical mile is 1852 m, so 1 m/hr = 1/1852 knot.
-        Call AddMeasureUnit(Table, "Knot", "MetersPerHour", 1 / (10 ^ 3) / 1.852, Main.txtKnot, 1, "Knot", "Knots", "", Main.lblKnot, "", False)
+        Call AddMeasureUnit(Table, "Knot", "MetersPerHour", 1 / (10 ^ 3) / 1.852, Main.txtKnot, PMC.Process, "Knot", "Knots", "", Main.lblKnot, "", False)
 
     End Sub
 
@@ -63,13 +63,13 @@ Public Module Velocity
     Friend Sub PopulateFields(ByRef Master As MeasureUnitTable)
         ' Calculate the next level up
         For Each Unit As MeasureUnit In Table.List
-            If Unit.ProcessMethod = 0 Or Unit.ProcessMethod = 1 Then
+            If Unit.ProcessMethod = PMC.PreProcess Or Unit.ProcessMethod = PMC.Process Then
                 Call PopulateField(Unit, FromParent(Table, Unit.Label, MasterData), "Dec")
             End If
         Next Unit
         ' Calculate ant post conversion data
         For Each Unit As MeasureUnit In Table.List
-            If Unit.ProcessMethod = 2 Then
+            If Unit.ProcessMethod = PMC.PostProcess Then
                 Call PopulatePostFields(Unit, Master)
             End If
         Next Unit
