@@ -76,7 +76,7 @@ Public Class AllVariables
 
     Private Sub UpdateFormula()
 
-        Dim LookAndFeel As New MCCalc.mcCalc
+        Dim Evaluator As New MCCalc.mcCalc
         ' Starts False, so the answer stays grey unless evaluate sets the flag.
         Dim needRedBG As Boolean = False
         Dim work As String
@@ -102,7 +102,7 @@ Public Class AllVariables
 
         ' Shows the substituted text, so the user can see exactly what the evaluator received.
         lblFormula.Text = work
-        txtAnswer.Text = LookAndFeel.evaluate(work, needRedBG).ToString
+        txtAnswer.Text = Evaluator.evaluate(work, needRedBG).ToString
         If needRedBG Then
             txtAnswer.BackColor = Color.Salmon
         Else

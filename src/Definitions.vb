@@ -20,9 +20,9 @@ Friend Module Definitions
     Friend clrBoxHasFocus As Color = SystemColors.Window
     Friend clrBoxHasLostFocus As Color = Color.LightSteelBlue
 
-    Friend Const K2ilo As Double = 0.001
-    Friend Const C2enti As Double = 1000
-    Friend Const M2ili As Double = 10000
+    Friend Const Kilo As Double = 0.001
+    Friend Const Centi As Double = 1000
+    Friend Const Milli As Double = 10000
     ''' <summary>
     ''' Chr maps codes above 127 through the system ANSI code page; on Windows-1252 these give
     ''' superscript two and three.

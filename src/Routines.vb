@@ -50,9 +50,9 @@ Public Module Routines
     End Sub
 
     ''' <summary>
-    ''' Normal colour: on a change of tab every box of every category is back to the focus colour.
+    ''' On a change of tab every box of every category is back to the focus colour.
     ''' </summary>
-    Friend Sub nmclr()
+    Friend Sub ResetAppearance()
         For Each Table As MeasureUnitTable In {Length.Table, Mass.Table, Volume.Table, Temperature.Table, Computer.Table, Time.Table, Velocity.Table, Area.Table, Custom.Table}
             For Each Unit As MeasureUnit In Table.List
                 SetAppearance(Unit.TextBox, clrBoxHasFocus, False)
