@@ -51,7 +51,7 @@ Public Module Area
             AddMeasureUnit(Table, "SquareMetre", "SquareMeter", 1, .txtSquareMetre, PMC.Process, "Square Metre", "Square Metre", "m" & Def.Squared, .lblSquareMetre, , True)
 
             'Square Inch point
-            AddMeasureUnit(Table, "SquareInch", "SquareFoot", 12 ^ 2, .txtSquareInch, PMC.Process, "Square Inch", "Square Inchs", "in" & Def.Squared, .lblSquareInch)
+            AddMeasureUnit(Table, "SquareInch", "SquareFoot", Foot2InchFact ^ 2, .txtSquareInch, PMC.Process, "Square Inch", "Square Inchs", "in" & Def.Squared, .lblSquareInch)
 
         End With
 

@@ -39,8 +39,8 @@ Public Module Length
         AddMeasureUnit(Table, "Kilometer", "Meter", 1 / 1000.0#, Main.txtKilometer, PMC.Process, "Kilometer", "Kilometer", "km", Main.lblKilometer, "", True) ' -- Kilometer
         AddMeasureUnit(Table, "Foot", "Foot", 1, Main.txtFoot, PMC.PreProcess, "Foot", "Feet", "ft", Main.lblFoot, "", True) ' -- Foot
         AddMeasureUnit(Table, "Inch", "Foot", Foot2InchFact, Main.txtInch, PMC.Process, "Inch", "Inches", "in", Main.lblInch, "", True) ' -- Inches
-        AddMeasureUnit(Table, "Yard", "Foot", 1 / 3.0#, Main.txtYard, PMC.Process, "Yard", "Yards", "yd", Main.lblYard, "", True) ' -- Yards
-        AddMeasureUnit(Table, "Mile", "Foot", 1 / 5280.0#, Main.txtMile, PMC.Process, "Mile", "Miles", "mi", Main.lblMile, "", True) ' -- Mile
+        AddMeasureUnit(Table, "Yard", "Foot", 1 / Yard2FootFact, Main.txtYard, PMC.Process, "Yard", "Yards", "yd", Main.lblYard, "", True) ' -- Yards
+        AddMeasureUnit(Table, "Mile", "Foot", 1 / Mile2FootFact, Main.txtMile, PMC.Process, "Mile", "Miles", "mi", Main.lblMile, "", True) ' -- Mile
         AddMeasureUnit(Table, "AU", "Meter", 1 / 149600000000.0#, Main.txtAU, PMC.Process, "AU", "AUs", "", Main.lblAU, "", False) ' -- Au
         AddMeasureUnit(Table, "LightYear", "Meter", 1 / 9461000000000000.0#, Main.txtLightYear, PMC.Process, "Light Year", "Light Years", "", Main.lblLightYear, "", False) ' -- Light Year
         AddMeasureUnit(Table, "Thou", "Foot", 12000, Main.txtThou, PMC.Process, "Thou", "Thous", "mil", Main.lblThou, "", False) ' -- Thou
@@ -146,7 +146,7 @@ Public Module Length
     ''' gives 6 in. Floor also applies to negatives, so -1.5 ft splits into -2 ft and 6 in.
     ''' </summary>
     Private Function InchesOnly(Feet As Double) As Double
-        Return Math.Round((Feet - Math.Floor(Feet)) * 12, 13)
+        Return Math.Round((Feet - Math.Floor(Feet)) * Foot2InchFact, 13)
     End Function
 #End Region
 

@@ -10,11 +10,7 @@ Friend Class MeasureUnitTable
     ''' case-sensitive.
     ''' </summary>
     Friend Function FindIndex(ByVal Identification As String) As Integer
-        Dim TempNumber As Integer
-
-        TempNumber = IndexList.IndexOf(Identification)
-
-        Return TempNumber
+        Return IndexList.IndexOf(Identification)
 
     End Function
 

@@ -28,9 +28,9 @@ Public Module Velocity
         Call AddMeasureUnit(Table, "MetersPerSec", "MetersPerHour", Hours2Seconds, Main.txtMetersPerSec, PMC.Process, "Meter / Sec", "Meters / Sec", "m/s", Main.lblMetersPerSec, "", True)
         Call AddMeasureUnit(Table, "CentimetersPerSec", "MetersPerHour", 0.02777777777777777777777778, Main.txtCentimetersPerSec, PMC.Process, "Centimeter / Sec", "Centimeters / Sec", "cm/s", Main.lblCentimetersPerSec, "", False)
         Call AddMeasureUnit(Table, "MilimetersPerSec", "MetersPerHour", 0.2777777777777777777777778, Main.txtMilimetersPerSec, PMC.Process, "Milimeter / Sec", "Milimeters / Sec", "mm/s", Main.lblMilimetersPerSec, "", False)
-        Call AddMeasureUnit(Table, "InchPerHour", "FootPerHour", 12, Main.txtInchPerHour, PMC.Process, "Inch / Hour", "Inchs / Hour", "in/hr", Main.lblInchPerHour, "", False)
+        Call AddMeasureUnit(Table, "InchPerHour", "FootPerHour", Foot2InchFact, Main.txtInchPerHour, PMC.Process, "Inch / Hour", "Inchs / Hour", "in/hr", Main.lblInchPerHour, "", False)
         Call AddMeasureUnit(Table, "FootPerHour", "FootPerHour", 1, Main.txtFootPerHour, PMC.Process, "Foot / Hour", "Feet / Hour", "ft/hr", Main.lblFootPerHour, "", False)
-        Call AddMeasureUnit(Table, "YardPerHour", "FootPerHour", 1 / 3, Main.txtYardPerHour, PMC.Process, "Yard / Hour", "Yards / Hour", "yd/hr", Main.lblYardPerHour, "", False)
+        Call AddMeasureUnit(Table, "YardPerHour", "FootPerHour", 1 / Yard2FootFact, Main.txtYardPerHour, PMC.Process, "Yard / Hour", "Yards / Hour", "yd/hr", Main.lblYardPerHour, "", False)
         ' A mile is 5280 ft, so 1 ft/hr = 1/5280 = 1.894e-4 mi/hr.
         Call AddMeasureUnit(Table, "MilesPerHour", "FootPerHour", 1.893939393939394 * (10 ^ -4), Main.txtMilePerHour, PMC.Process, "Mile / Hour", "Miles / Hour", "mi/hr", Main.lblMilePerHour, "", True)
         Call AddMeasureUnit(Table, "InchPerSec", "FootPerHour", 3.333333333333333333333333 / 1000, Main.txtInchPerSec, PMC.Process, "Inch / Sec", "Inchs / Sec", "in/s", Main.lblInchPerSec, "", False)
@@ -108,7 +108,7 @@ Public Module Velocity
     ''' </summary>
     Private Function Foot2Meter(ByVal Input As Double) As Double
 
-        Return DirectConversion(Input, 0.3048)
+        Return DirectConversion(Input, Foot2MeterFact)
 
     End Function
 
@@ -135,7 +135,7 @@ Public Module Velocity
     ''' </summary>
     Private Function InchesOnly(ByVal Feet As Double) As Double
 
-        InchesOnly = Round((Feet - Floor(Feet)) * 12, 9)
+        InchesOnly = Round((Feet - Floor(Feet)) * Foot2InchFact, 9)
 
     End Function
 
